@@ -1,0 +1,2 @@
+Partial Class Database1DataSet1 
+End Class
