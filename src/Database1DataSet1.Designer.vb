@@ -621,3 +621,139 @@ Partial Public Class Database1DataSet1
         End Property
     End Class
 End Class
+
+Namespace Database1DataSet1TableAdapters
+    
+    '''<summary>
+    '''Represents the connection and commands used to retrieve and save data.
+    '''</summary>
+    <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     Global.System.ComponentModel.ToolboxItem(true)>  _
+    Partial Public Class Troop_RosterTableAdapter
+        Inherits Global.System.ComponentModel.Component
+        
+        'The table has no key: a row is found by its original values, a NULL matching a NULL, and only one of equal rows is touched.
+        Private Const WhereOriginalRow As String = " WHERE ctid = (SELECT ctid FROM ""Troop Roster"" WHERE ""Name"" IS NOT DISTINCT FROM @Original_Name"& _ 
+            " AND ""Patrol"" IS NOT DISTINCT FROM @Original_Patrol AND ""Phone Number"" IS NOT DISTINCT FROM @Original_Phone_Number LIMIT 1)"
+        
+        Private _adapter As Global.Npgsql.NpgsqlDataAdapter
+        
+        Private _connection As Global.Npgsql.NpgsqlConnection
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub New()
+            MyBase.New
+            Me.ClearBeforeFill = true
+        End Sub
+        
+        Public Property ClearBeforeFill() As Boolean
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend ReadOnly Property Connection() As Global.Npgsql.NpgsqlConnection
+            Get
+                If (Me._connection Is Nothing) Then
+                    Me._connection = New Global.Npgsql.NpgsqlConnection(Global.WindowsApplication1.My.MySettings.Default.Database1ConnectionString)
+                End If
+                Return Me._connection
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private ReadOnly Property Adapter() As Global.Npgsql.NpgsqlDataAdapter
+            Get
+                If (Me._adapter Is Nothing) Then
+                    Me.InitAdapter
+                End If
+                Return Me._adapter
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private Sub InitAdapter()
+            Me._adapter = New Global.Npgsql.NpgsqlDataAdapter("SELECT ""Name"", ""Patrol"", ""Phone Number"" FROM ""Troop Roster""", Me.Connection)
+            'TableAdapterManager.UpdateAll accepts the rows once its transaction commits.
+            Me._adapter.AcceptChangesDuringUpdate = false
+            Me._adapter.InsertCommand = New Global.Npgsql.NpgsqlCommand("INSERT INTO ""Troop Roster"" (""Name"", ""Patrol"", ""Phone Number"") VALUES (@Name, @Patrol, @Phone_Number)", Me.Connection)
+            AddParameters(Me._adapter.InsertCommand, "", Global.System.Data.DataRowVersion.Current)
+            Me._adapter.UpdateCommand = New Global.Npgsql.NpgsqlCommand("UPDATE ""Troop Roster"" SET ""Name"" = @Name, ""Patrol"" = @Patrol, ""Phone Number"" = @Phone_Number" & WhereOriginalRow, Me.Connection)
+            AddParameters(Me._adapter.UpdateCommand, "", Global.System.Data.DataRowVersion.Current)
+            AddParameters(Me._adapter.UpdateCommand, "Original_", Global.System.Data.DataRowVersion.Original)
+            Me._adapter.DeleteCommand = New Global.Npgsql.NpgsqlCommand("DELETE FROM ""Troop Roster""" & WhereOriginalRow, Me.Connection)
+            AddParameters(Me._adapter.DeleteCommand, "Original_", Global.System.Data.DataRowVersion.Original)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private Shared Sub AddParameters(ByVal command As Global.Npgsql.NpgsqlCommand, ByVal prefix As String, ByVal version As Global.System.Data.DataRowVersion)
+            For Each column As String In New String() {"Name", "Patrol", "Phone Number"}
+                command.Parameters.Add(prefix & column.Replace(" ", "_"), Global.NpgsqlTypes.NpgsqlDbType.Varchar, 50, column).SourceVersion = version
+            Next
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overridable Function Fill(ByVal dataTable As Database1DataSet1.Troop_RosterDataTable) As Integer
+            If (Me.ClearBeforeFill = true) Then
+                dataTable.Clear
+            End If
+            Return Me.Adapter.Fill(dataTable)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Function Update(ByVal dataRows() As Global.System.Data.DataRow) As Integer
+            Return Me.Adapter.Update(dataRows)
+        End Function
+    End Class
+    
+    '''<summary>
+    '''Saves the changes of a Database1DataSet1 in one transaction.
+    '''</summary>
+    <Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
+     Global.System.ComponentModel.ToolboxItem(true)>  _
+    Partial Public Class TableAdapterManager
+        Inherits Global.System.ComponentModel.Component
+        
+        Public Property UpdateOrder() As UpdateOrderOption
+        
+        Public Property Troop_RosterTableAdapter() As Troop_RosterTableAdapter
+        
+        'UpdateAll leaves the DataSet as it was when a save fails, so there is nothing to restore from a backup.
+        Public Property BackupDataSetBeforeUpdate() As Boolean
+        
+        '''<summary>
+        '''Writes the added, changed and deleted rows in the order UpdateOrder names, all or none, and returns how many it wrote.
+        '''</summary>
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overridable Function UpdateAll(ByVal dataSet As Database1DataSet1) As Integer
+            Dim table As Database1DataSet1.Troop_RosterDataTable = dataSet.Troop_Roster
+            Dim added() As Global.System.Data.DataRow = table.Select(Nothing, Nothing, Global.System.Data.DataViewRowState.Added)
+            Dim changed() As Global.System.Data.DataRow = table.Select(Nothing, Nothing, Global.System.Data.DataViewRowState.ModifiedCurrent)
+            Dim deleted() As Global.System.Data.DataRow = table.Select(Nothing, Nothing, Global.System.Data.DataViewRowState.Deleted)
+            Dim steps()() As Global.System.Data.DataRow = New Global.System.Data.DataRow()() {added, changed, deleted}
+            If (Me.UpdateOrder = UpdateOrderOption.UpdateInsertDelete) Then
+                steps = New Global.System.Data.DataRow()() {changed, added, deleted}
+            End If
+            Dim result As Integer = 0
+            Dim connection As Global.Npgsql.NpgsqlConnection = Me.Troop_RosterTableAdapter.Connection
+            connection.Open
+            Try 
+                Using transaction As Global.Npgsql.NpgsqlTransaction = connection.BeginTransaction
+                    For Each rows As Global.System.Data.DataRow() In steps
+                        result = (result + Me.Troop_RosterTableAdapter.Update(rows))
+                    Next
+                    transaction.Commit
+                End Using
+            Finally
+                connection.Close
+            End Try
+            table.AcceptChanges
+            Return result
+        End Function
+        
+        '''<summary>
+        '''Update Order Option
+        '''</summary>
+        Public Enum UpdateOrderOption
+            InsertUpdateDelete = 0
+            UpdateInsertDelete = 1
+        End Enum
+    End Class
+End Namespace
