@@ -204,6 +204,7 @@ Partial Class Form13
         '
         'Troop_RosterDataGridView
         '
+        Me.Troop_RosterDataGridView.AllowUserToAddRows = False
         Me.Troop_RosterDataGridView.AutoGenerateColumns = False
         Me.Troop_RosterDataGridView.ColumnHeadersHeightSizeMode = System.Windows.Forms.DataGridViewColumnHeadersHeightSizeMode.AutoSize
         Me.Troop_RosterDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.DataGridViewTextBoxColumn1, Me.DataGridViewTextBoxColumn2, Me.DataGridViewTextBoxColumn3})

@@ -4,6 +4,7 @@ Public Class Form13
         ' Commit the grid's pending cell and row edits first, otherwise UpdateAll misses the last
         ' typed change.
         Me.Validate()
+        Me.Troop_RosterDataGridView.EndEdit()
         Me.Troop_RosterBindingSource.EndEdit()
         Me.TableAdapterManager.UpdateAll(Me.Database1DataSet1)
 
@@ -18,6 +19,18 @@ Public Class Form13
     Private Sub PrintToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrintToolStripMenuItem.Click
         PrintForm1.PrinterSettings.Copies = 1
         PrintForm1.Print()
+    End Sub
+
+    Private Sub Troop_RosterBindingSource_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles Troop_RosterBindingSource.ListChanged
+        ' Under Mono, Add new leaves the grid's current cell where it was, or on none: move it to the new row.
+        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded AndAlso CType(Me.Troop_RosterBindingSource(e.NewIndex), DataRowView).IsNew Then
+            Me.Troop_RosterDataGridView.CurrentCell = Me.Troop_RosterDataGridView.Rows(e.NewIndex).Cells(0)
+        End If
+    End Sub
+
+    Private Sub BindingNavigatorPositionItem_KeyDown(ByVal sender As Object, ByVal e As KeyEventArgs) Handles BindingNavigatorPositionItem.KeyDown
+        ' Mono's BindingNavigator ignores a typed position: move to it on Enter.
+        If e.KeyCode = Keys.Enter Then Me.Troop_RosterBindingSource.Position = CInt(Val(Me.BindingNavigatorPositionItem.Text)) - 1
     End Sub
 
 End Class
