@@ -6,8 +6,11 @@
 set -euo pipefail
 cd "$(dirname "$0")"
 
-packages="mono-complete xvfb xdotool imagemagick poppler-utils postgresql cups printer-driver-cups-pdf"
-missing=$(dpkg-query -W -f '${db:Status-Status} ${Package}\n' $packages 2>/dev/null | awk '$1 == "installed" { print $2 }' | sort | comm -13 - <(tr ' ' '\n' <<< "$packages" | sort))
+packages="mono-complete xvfb postgresql cups printer-driver-cups-pdf"
+missing=""
+for package in $packages; do
+    [ "$(dpkg-query -W -f '${db:Status-Status}' "$package" 2>/dev/null)" = installed ] || missing="$missing $package"
+done
 if [ -n "$missing" ]; then
     apt-get update -q
     DEBIAN_FRONTEND=noninteractive apt-get install -y -q $missing
@@ -27,7 +30,7 @@ for db in database1 database1_test; do
 done
 
 service cups start
-until lpstat -r >/dev/null 2>&1; do sleep 1; done
+until lpstat -r 2>/dev/null | grep "is running" >/dev/null; do sleep 1; done
 if ! lpstat -p PDF >/dev/null 2>&1; then
     lpadmin -p PDF -E -v cups-pdf:/ -P /usr/share/ppd/cups-pdf/CUPS-PDF_opt.ppd
 fi
