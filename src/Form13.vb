@@ -22,9 +22,13 @@ Public Class Form13
     End Sub
 
     Private Sub Troop_RosterBindingSource_ListChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ListChangedEventArgs) Handles Troop_RosterBindingSource.ListChanged
-        ' Under Mono, Add new leaves the grid's current cell where it was, or on none: move it to the new row.
-        If e.ListChangedType = System.ComponentModel.ListChangedType.ItemAdded AndAlso CType(Me.Troop_RosterBindingSource(e.NewIndex), DataRowView).IsNew Then
+        If e.ListChangedType <> System.ComponentModel.ListChangedType.ItemAdded Then Return
+        If CType(Me.Troop_RosterBindingSource(e.NewIndex), DataRowView).IsNew Then
+            ' Under Mono, Add new leaves the grid's current cell where it was, or on none: move it to the new row.
             Me.Troop_RosterDataGridView.CurrentCell = Me.Troop_RosterDataGridView.Rows(e.NewIndex).Cells(0)
+        ElseIf Me.Troop_RosterDataGridView.Rows.Count > Me.Troop_RosterBindingSource.Count Then
+            ' Mono's DataView announces the new row again once it is committed, and the grid adds it twice.
+            Me.Troop_RosterDataGridView.Rows.RemoveAt(Me.Troop_RosterDataGridView.Rows.Count - 1)
         End If
     End Sub
 

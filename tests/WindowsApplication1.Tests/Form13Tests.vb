@@ -94,6 +94,7 @@ Public Class Form13Tests
             Click(form, "BindingNavigatorDeleteItem")
             Add(form, "Dan Fay", "Bear", "555-0104")
             Type(form, 0, 1, "Fox")
+            Assert.Equal(3, form.Troop_RosterDataGridView.Rows.Count)
             Click(form, "Troop_RosterBindingNavigatorSaveItem")
         End Using
         Assert.Equal({"Ann Lee|Fox|555-0101", "Cal Dee|Owl|-", "Dan Fay|Bear|555-0104"}, Roster.Rows())
